@@ -11,20 +11,21 @@ Imports System.Threading
 Module Ui
     Sub OnMainForm(ByVal body As Action(Of WindowsApplication21.Form1))
         Dim failure As Exception = Nothing
-        Dim thread As New Thread(Sub()
-                                     Try
-                                         Dim form = WindowsApplication21.My.Forms.Form1
-                                         form.Show()
-                                         Assert.True(WaitFor(Function() Not form.tmr1.Enabled), "the first tick did not come")
-                                         Try
-                                             body(form)
-                                         Finally
-                                             form.Close()
-                                         End Try
-                                     Catch ex As Exception
-                                         failure = ex
-                                     End Try
-                                 End Sub)
+        Dim thread As New Thread(
+            Sub()
+                Try
+                    Dim form = WindowsApplication21.My.Forms.Form1
+                    form.Show()
+                    Assert.True(WaitFor(Function() Not form.tmr1.Enabled), "the first tick did not come")
+                    Try
+                        body(form)
+                    Finally
+                        form.Close()
+                    End Try
+                Catch ex As Exception
+                    failure = ex
+                End Try
+            End Sub)
         thread.SetApartmentState(ApartmentState.STA)
         thread.IsBackground = True
         thread.Start()
@@ -45,12 +46,13 @@ Module Ui
     ''' <summary>Answers the next modal dialog from a timer, once it is shown, as a user would.</summary>
     Sub WhenDialogShown(ByVal answer As Action(Of Form))
         Dim timer As New System.Windows.Forms.Timer With {.Interval = 100}
-        AddHandler timer.Tick, Sub()
-                                   Dim dialog = Application.OpenForms.Cast(Of Form)().LastOrDefault(Function(f) f.Modal AndAlso f.Visible)
-                                   If dialog Is Nothing Then Return
-                                   timer.Dispose()
-                                   answer(dialog)
-                               End Sub
+        AddHandler timer.Tick,
+            Sub()
+                Dim dialog = Application.OpenForms.Cast(Of Form)().LastOrDefault(Function(f) f.Modal AndAlso f.Visible)
+                If dialog Is Nothing Then Return
+                timer.Dispose()
+                answer(dialog)
+            End Sub
         timer.Start()
     End Sub
 
