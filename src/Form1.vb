@@ -89,6 +89,7 @@ Public Class Form1
     Private Sub HB1_Scroll(ByVal sender As Object, ByVal e As System.Windows.Forms.ScrollEventArgs) Handles HB1.Scroll
         On Error Resume Next
 
+        HB1.Value = e.NewValue
         Label1.Text = HB1.Value
         pb1.BackColor = FromArgb(255, HB1.Value, HB2.Value, HB3.Value)
         ' HB values stay within 0..255, so the narrowing to Byte holds.
@@ -110,6 +111,7 @@ Public Class Form1
     Private Sub HB2_Scroll(ByVal sender As Object, ByVal e As System.Windows.Forms.ScrollEventArgs) Handles HB2.Scroll
         On Error Resume Next
 
+        HB2.Value = e.NewValue
         Label2.Text = HB2.Value
         pb1.BackColor = FromArgb(255, HB1.Value, HB2.Value, HB3.Value)
         RGBtoHEX(HB1.Value, HB2.Value, HB3.Value)
@@ -119,6 +121,7 @@ Public Class Form1
     Private Sub HB3_Scroll(ByVal sender As Object, ByVal e As System.Windows.Forms.ScrollEventArgs) Handles HB3.Scroll
         On Error Resume Next
 
+        HB3.Value = e.NewValue
         Label3.Text = HB3.Value
         pb1.BackColor = FromArgb(255, HB1.Value, HB2.Value, HB3.Value)
         RGBtoHEX(HB1.Value, HB2.Value, HB3.Value)

@@ -33,23 +33,28 @@ Public Class AboutBox1Tests
     End Sub
 
     <Fact>
-    Sub TextThatIsNotANumberThrowsBeforeAnythingChanges()
+    Sub TextThatIsNotAChannelValueChangesNothingAndKeepsTheDialogOpen()
         OnMainForm(
             Sub(form)
                 Dim thrown As Exception = Nothing
+                Dim stayedOpen As New List(Of Boolean)
                 WhenDialogShown(
                     Sub(dialog)
                         Dim box = DirectCast(dialog, AboutBox1)
-                        box.TextBox1.Text = "abc"
-                        Try
-                            box.Button1.PerformClick()
-                        Catch ex As Exception
-                            thrown = ex
-                        End Try
+                        For Each typed In {"abc", "300"}
+                            box.TextBox1.Text = typed
+                            Try
+                                box.Button1.PerformClick()
+                            Catch ex As Exception
+                                thrown = ex
+                            End Try
+                            stayedOpen.Add(box.Visible)
+                        Next
                         box.Close()
                     End Sub)
                 Raise(form.Label4, "OnClick", EventArgs.Empty)
-                Assert.IsType(Of InvalidCastException)(thrown)
+                Assert.Null(thrown)
+                Assert.Equal({True, True}, stayedOpen)
                 Assert.Equal(0, form.HB1.Value)
                 Assert.Equal("0", form.Label1.Text)
                 Assert.False(form.tmr1.Enabled)
